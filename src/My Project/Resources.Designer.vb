@@ -1,0 +1,28 @@
+'------------------------------------------------------------------------------
+' Strongly typed access to the resources in Resources.resx.
+'------------------------------------------------------------------------------
+
+Namespace My.Resources
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("WindowsApplication1.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property PS_Logo() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("PS_Logo"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
