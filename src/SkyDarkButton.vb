@@ -15,7 +15,6 @@ Public Class SkyDarkButton
 
     Public Sub New()
         DoubleBuffered = True
-        SetStyle(ControlStyles.ResizeRedraw, True)
     End Sub
 
     Public Property State As MouseState
@@ -68,10 +67,5 @@ Public Class SkyDarkButton
     Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
         MyBase.OnMouseUp(e)
         State = MouseState.Over
-    End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
     End Sub
 End Class

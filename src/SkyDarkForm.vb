@@ -12,7 +12,6 @@ Public Class SkyDarkForm
 
     Public Sub New()
         DoubleBuffered = True
-        SetStyle(ControlStyles.ResizeRedraw, True)
     End Sub
 
     Private ReadOnly Property CloseMark As Rectangle
@@ -53,10 +52,5 @@ Public Class SkyDarkForm
         If e.Button = MouseButtons.Left AndAlso CloseMark.Contains(e.Location) Then
             FindForm().Close()
         End If
-    End Sub
-
-    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
     End Sub
 End Class
