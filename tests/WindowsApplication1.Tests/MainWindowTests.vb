@@ -51,13 +51,16 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub CtrlCAndDoubleClickCopyTheSelectedMatch()
-        TestRegEx("[\d.]{7,13}")
+        TestRegEx("[\d.]{7,13}|^")
         window.Label4.Text = ""
-        window.ListBox1.SelectedIndex = 1
-        Assert.Equal("2", window.Label4.Text)
+        window.ListBox1.SelectedIndex = 2
+        Assert.Equal("3", window.Label4.Text)
         Assert.Equal({"Text copied to clipboard!"}, Answering(Sub() Raise(window.ListBox1, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.C))))
         Assert.Equal("192.168.1.20" & Environment.NewLine, Clipboard.GetText())
         Assert.Equal({"Text copied to clipboard!"}, Answering(Sub() Raise(window.ListBox1, "OnDoubleClick", EventArgs.Empty)))
+        Assert.Equal("192.168.1.20", Clipboard.GetText())
+        window.ListBox1.SelectedIndex = 0
+        Assert.Empty(Answering(Sub() Raise(window.ListBox1, "OnDoubleClick", EventArgs.Empty)))
         Assert.Equal("192.168.1.20", Clipboard.GetText())
     End Sub
 
