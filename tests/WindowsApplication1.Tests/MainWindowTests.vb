@@ -37,7 +37,14 @@ Public Class MainWindowTests
         Assert.Equal({"Loaded (0) Items.", "RegEx NOT Working or Wrong - Try other RegEx"}, TestRegEx("zzz"))
         Assert.Empty(Items())
         Assert.Equal("0", window.Label4.Text)
+
+        Assert.Equal({InvalidPatternMessage()}, TestRegEx("["))
+        Assert.Empty(Items())
     End Sub
+
+    Private Function InvalidPatternMessage() As String
+        Return Assert.ThrowsAny(Of ArgumentException)(Function() New Text.RegularExpressions.Regex("[")).Message
+    End Function
 
     <Fact>
     Public Sub EnterInEitherBoxRunsTheSameFetchAndMatch()
@@ -46,6 +53,10 @@ Public Class MainWindowTests
             window.TextBox1.Text = PageAddress()
             Assert.Equal({"Loaded (2) Items."}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))))
             Assert.Equal({"10.0.0.1", "192.168.1.20"}, Items())
+            window.TextBox2.Text = "["
+            Assert.Equal({InvalidPatternMessage()}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))))
+            Assert.Empty(Items())
+            window.TextBox2.Text = "[\d.]{7,13}"
         Next
     End Sub
 
