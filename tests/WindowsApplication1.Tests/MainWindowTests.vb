@@ -51,10 +51,10 @@ Public Class MainWindowTests
         For Each box In {window.TextBox1, window.TextBox2}
             window.ListBox1.Items.Clear()
             window.TextBox1.Text = PageAddress()
-            Assert.Equal({"Loaded (2) Items."}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))))
+            Assert.Equal({"Loaded (2) Items."}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))))
             Assert.Equal({"10.0.0.1", "192.168.1.20"}, Items())
             window.TextBox2.Text = "["
-            Assert.Equal({InvalidPatternMessage()}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))))
+            Assert.Equal({InvalidPatternMessage()}, Answering(Sub() Raise(box, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))))
             Assert.Empty(Items())
             window.TextBox2.Text = "[\d.]{7,13}"
         Next
